@@ -252,7 +252,8 @@ Public Class Form1
 
     Private Sub BlackToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles BlackToolStripMenuItem1.Click
         ' Black text is allowed only when all three boxes have a white background.
-        If InputTextBox.BackColor = Color.White And OutputTextBox.BackColor = Color.White And KeyWordBox.BackColor = Color.White Then
+        ' ToArgb lets the default system colour Window count as white; it never equals Color.White.
+        If InputTextBox.BackColor.ToArgb = Color.White.ToArgb And OutputTextBox.BackColor.ToArgb = Color.White.ToArgb And KeyWordBox.BackColor.ToArgb = Color.White.ToArgb Then
             OutputTextBox.ForeColor = Color.Black
             InputTextBox.ForeColor = Color.Black
             KeyWordBox.ForeColor = Color.Black

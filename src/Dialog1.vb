@@ -1,0 +1,10 @@
+''' <summary>
+''' How To window opened from Help > How To > Use Cipher Bot 2010.
+''' </summary>
+Public Class Dialog1
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.Close()
+    End Sub
+
+End Class

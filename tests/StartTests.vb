@@ -1,0 +1,62 @@
+''' <summary>
+''' Starts the built program on the test display and watches its windows with xdotool.
+''' </summary>
+Public Class StartTests
+
+    Private Function Xdotool(args As String) As String()
+        Dim p = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim out = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return out.Split({ChrW(10), "="c}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ' Windows left by other tests in this process stay mapped on the display, and xdotool's --pid
+    ' finds no pid on Mono's windows, so only windows that were not there before the start count.
+    Private Before As String()
+
+    ' The visible windows of that name, with their widths; the main window is the wide one.
+    Private Function Windows(name As String) As Dictionary(Of String, Integer)
+        Dim found As New Dictionary(Of String, Integer)
+        For Each id In Xdotool("search --onlyvisible --name """ & name & """").Except(Before)
+            Dim geometry = Xdotool("getwindowgeometry --shell " & id)
+            found(id) = CInt(geometry(Array.IndexOf(geometry, "WIDTH") + 1))
+        Next
+        Return found
+    End Function
+
+    Private Function MainWindow() As String
+        Return Windows("^Cipher Bot 2010$").FirstOrDefault(Function(w) w.Value > 800).Key
+    End Function
+
+    Private Function WaitFor(found As Func(Of Boolean), seconds As Integer) As Boolean
+        Dim clock = Stopwatch.StartNew()
+        Do Until found()
+            If clock.Elapsed.TotalSeconds > seconds Then Return False
+            Threading.Thread.Sleep(250)
+        Loop
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub SplashThenMainWindowThenExit()
+        Before = Xdotool("search --onlyvisible --name .")
+        Dim program = Process.Start(New ProcessStartInfo("mono", """" & New Uri(GetType(CipherBot2010.Form1).Assembly.CodeBase).LocalPath & """") With {.UseShellExecute = False})
+        Try
+            Dim splash = Function() Windows("^Version 1.0.0.0$").Count > 0
+            Assert.True(WaitFor(splash, 20))
+            Assert.Null(MainWindow())
+            Assert.True(WaitFor(Function() MainWindow() IsNot Nothing, 30))
+            Assert.False(splash())
+            ' The Exit button's centre, (777, 487) of the designer's 827 x 511, scaled to the window.
+            Dim main = MainWindow()
+            Dim size = Xdotool("getwindowgeometry --shell " & main)
+            Dim x = 777 * CInt(size(Array.IndexOf(size, "WIDTH") + 1)) \ 827
+            Dim y = 487 * CInt(size(Array.IndexOf(size, "HEIGHT") + 1)) \ 511
+            Xdotool("mousemove --window " & main & " " & x & " " & y & " click 1")
+            Assert.True(program.WaitForExit(10000))
+        Finally
+            If Not program.HasExited Then program.Kill()
+        End Try
+    End Sub
+
+End Class
