@@ -14,18 +14,19 @@ Public Class StartTests
     ' finds no pid on Mono's windows, so only windows that were not there before the start count.
     Private Before As String()
 
-    ' The visible windows of that name, with their widths; the main window is the wide one.
-    Private Function Windows(name As String) As Dictionary(Of String, Integer)
-        Dim found As New Dictionary(Of String, Integer)
-        For Each id In Xdotool("search --onlyvisible --name """ & name & """").Except(Before)
-            Dim geometry = Xdotool("getwindowgeometry --shell " & id)
-            found(id) = CInt(geometry(Array.IndexOf(geometry, "WIDTH") + 1))
-        Next
-        Return found
+    ' One value (WIDTH, HEIGHT) of a window's geometry.
+    Private Function Geometry(id As String, key As String) As Integer
+        Dim shell = Xdotool("getwindowgeometry --shell " & id)
+        Return CInt(shell(Array.IndexOf(shell, key) + 1))
     End Function
 
+    Private Function Windows(name As String) As String()
+        Return Xdotool("search --onlyvisible --name """ & name & """").Except(Before).ToArray()
+    End Function
+
+    ' The main window is the wide one; the splash's title label has the same name.
     Private Function MainWindow() As String
-        Return Windows("^Cipher Bot 2010$").FirstOrDefault(Function(w) w.Value > 800).Key
+        Return Windows("^Cipher Bot 2010$").FirstOrDefault(Function(id) Geometry(id, "WIDTH") > 800)
     End Function
 
     Private Function WaitFor(found As Func(Of Boolean), seconds As Integer) As Boolean
@@ -42,16 +43,15 @@ Public Class StartTests
         Before = Xdotool("search --onlyvisible --name .")
         Dim program = Process.Start(New ProcessStartInfo("mono", """" & New Uri(GetType(CipherBot2010.Form1).Assembly.CodeBase).LocalPath & """") With {.UseShellExecute = False})
         Try
-            Dim splash = Function() Windows("^Version 1.0.0.0$").Count > 0
+            Dim splash = Function() Windows("^Version 1.0.0.0$").Length > 0
             Assert.True(WaitFor(splash, 20))
             Assert.Null(MainWindow())
             Assert.True(WaitFor(Function() MainWindow() IsNot Nothing, 30))
             Assert.False(splash())
             ' The Exit button's centre, (777, 487) of the designer's 827 x 511, scaled to the window.
             Dim main = MainWindow()
-            Dim size = Xdotool("getwindowgeometry --shell " & main)
-            Dim x = 777 * CInt(size(Array.IndexOf(size, "WIDTH") + 1)) \ 827
-            Dim y = 487 * CInt(size(Array.IndexOf(size, "HEIGHT") + 1)) \ 511
+            Dim x = 777 * Geometry(main, "WIDTH") \ 827
+            Dim y = 487 * Geometry(main, "HEIGHT") \ 511
             Xdotool("mousemove --window " & main & " " & x & " " & y & " click 1")
             Assert.True(program.WaitForExit(10000))
         Finally
