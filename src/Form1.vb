@@ -23,7 +23,7 @@ Public Class Form1
     Private Sub Encrypt_Click(sender As Object, e As EventArgs) Handles EncryptButton.Click
 
 
-        If InputTextBox.Text = "" Or KeyWordBox.Text = "" Then
+        If InputTextBox.Text = "" Or Not KeyWordBox.Text Like "*[a-zA-Z]*" Then
             MsgBox("Please Input Text into both Keyword and Input Boxes.", MsgBoxStyle.Exclamation, MessageBoxButtons.OK)
             Exit Sub
         End If
@@ -48,7 +48,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Decrypt_Click(sender As Object, e As EventArgs) Handles DecryptButton.Click
 
-        If InputTextBox.Text = "" Or KeyWordBox.Text = "" Then
+        If InputTextBox.Text = "" Or Not KeyWordBox.Text Like "*[a-zA-Z]*" Then
             MsgBox("Please Input Text into both Keyword and Input Boxes.", MsgBoxStyle.Exclamation, MessageBoxButtons.OK)
             Exit Sub
         End If
@@ -86,9 +86,9 @@ Public Class Form1
         ' checks.
         KeywordInput = KeywordInput.ToUpper
 
-        ' The keyword must keep at least one letter after this strip, because KeywordInput(0) is
-        ' read without a length check. The empty-box test in the click handlers does not catch a
-        ' keyword like "123".
+        ' The keyword keeps at least one letter after this strip, because KeywordInput(0) is read
+        ' without a length check: the empty-box test in the click handlers also refuses a keyword
+        ' with no letters, like "123".
         KeywordInput = System.Text.RegularExpressions.Regex.Replace(KeywordInput, "[^a-zA-Z]+?", "")
 
         'Grab First Letter of Keyword
@@ -104,7 +104,7 @@ Public Class Form1
             If (i > 0) Then
 
                 'Check for Double Letters in Keyword (including word)
-                For j = n To 0 Step -1
+                For j = n - 1 To 0 Step -1
                     'Check for Doubles if Not i == 0
                     If KeywordOutput(j) = KeywordInput(i) And i > 0 Then
 

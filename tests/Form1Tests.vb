@@ -65,6 +65,10 @@ Public Class Form1Tests
             f.Controls("OutputTextBox").Text = "kept"
             f.Controls("InputTextBox").Text = "bay"
             Assert.True(Click(f, "EncryptButton"))
+            ' A keyword with no letters counts as empty.
+            f.Controls("KeyWordBox").Text = "1 2!"
+            Assert.True(Click(f, "EncryptButton"))
+            Assert.True(Click(f, "DecryptButton"))
             f.Controls("KeyWordBox").Text = "KEY"
             f.Controls("InputTextBox").Text = ""
             Assert.True(Click(f, "DecryptButton"))

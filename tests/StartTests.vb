@@ -1,5 +1,6 @@
 ''' <summary>
-''' Starts the built program on the test display and watches its windows with xdotool.
+''' Starts the built program on the test display and watches its windows with xdotool; the
+''' splash's hand-over to the main window is also tried in this process.
 ''' </summary>
 Public Class StartTests
 
@@ -57,6 +58,24 @@ Public Class StartTests
         Finally
             If Not program.HasExited Then program.Kill()
         End Try
+    End Sub
+
+    ' The splash shows the main window once, and closing the main window with its close box
+    ' closes the hidden splash, the program's main form, too.
+    <Fact>
+    Public Sub ClosingMainWindowClosesSplash()
+        Dim splash As New CipherBot2010.SplashScreen1
+        splash.Show()
+        Dim main As Form = Nothing
+        Assert.True(WaitFor(Function()
+                                Application.DoEvents()
+                                main = Application.OpenForms.OfType(Of CipherBot2010.Form1).FirstOrDefault(Function(f) f.Visible)
+                                Return main IsNot Nothing
+                            End Function, 20))
+        Assert.False(splash.Visible)
+        main.Close()
+        Application.DoEvents()
+        Assert.True(splash.IsDisposed)
     End Sub
 
 End Class
