@@ -28,12 +28,12 @@ Partial Class Form1
         Me.Button2 = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EaraseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DecryptedMessageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EncryptedMessageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HistoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EraseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InputToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OutputToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KeywordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HistoryToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HistoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TextColorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -105,35 +105,35 @@ Partial Class Form1
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EaraseToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EraseToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(35, 20)
         Me.FileToolStripMenuItem.Text = "File"
         '
-        'EaraseToolStripMenuItem
+        'EraseToolStripMenuItem
         '
-        Me.EaraseToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DecryptedMessageToolStripMenuItem, Me.EncryptedMessageToolStripMenuItem, Me.HistoryToolStripMenuItem, Me.AllToolStripMenuItem, Me.HistoryToolStripMenuItem1})
-        Me.EaraseToolStripMenuItem.Name = "EaraseToolStripMenuItem"
-        Me.EaraseToolStripMenuItem.Size = New System.Drawing.Size(112, 22)
-        Me.EaraseToolStripMenuItem.Text = "Erase"
+        Me.EraseToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InputToolStripMenuItem, Me.OutputToolStripMenuItem, Me.KeywordToolStripMenuItem, Me.AllToolStripMenuItem, Me.HistoryToolStripMenuItem})
+        Me.EraseToolStripMenuItem.Name = "EraseToolStripMenuItem"
+        Me.EraseToolStripMenuItem.Size = New System.Drawing.Size(112, 22)
+        Me.EraseToolStripMenuItem.Text = "Erase"
         '
-        'DecryptedMessageToolStripMenuItem
+        'InputToolStripMenuItem
         '
-        Me.DecryptedMessageToolStripMenuItem.Name = "DecryptedMessageToolStripMenuItem"
-        Me.DecryptedMessageToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
-        Me.DecryptedMessageToolStripMenuItem.Text = "Input "
+        Me.InputToolStripMenuItem.Name = "InputToolStripMenuItem"
+        Me.InputToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
+        Me.InputToolStripMenuItem.Text = "Input "
         '
-        'EncryptedMessageToolStripMenuItem
+        'OutputToolStripMenuItem
         '
-        Me.EncryptedMessageToolStripMenuItem.Name = "EncryptedMessageToolStripMenuItem"
-        Me.EncryptedMessageToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
-        Me.EncryptedMessageToolStripMenuItem.Text = "Output"
+        Me.OutputToolStripMenuItem.Name = "OutputToolStripMenuItem"
+        Me.OutputToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
+        Me.OutputToolStripMenuItem.Text = "Output"
         '
-        'HistoryToolStripMenuItem
+        'KeywordToolStripMenuItem
         '
-        Me.HistoryToolStripMenuItem.Name = "HistoryToolStripMenuItem"
-        Me.HistoryToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
-        Me.HistoryToolStripMenuItem.Text = "Keyword"
+        Me.KeywordToolStripMenuItem.Name = "KeywordToolStripMenuItem"
+        Me.KeywordToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
+        Me.KeywordToolStripMenuItem.Text = "Keyword"
         '
         'AllToolStripMenuItem
         '
@@ -141,11 +141,11 @@ Partial Class Form1
         Me.AllToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
         Me.AllToolStripMenuItem.Text = "All"
         '
-        'HistoryToolStripMenuItem1
+        'HistoryToolStripMenuItem
         '
-        Me.HistoryToolStripMenuItem1.Name = "HistoryToolStripMenuItem1"
-        Me.HistoryToolStripMenuItem1.Size = New System.Drawing.Size(127, 22)
-        Me.HistoryToolStripMenuItem1.Text = "History"
+        Me.HistoryToolStripMenuItem.Name = "HistoryToolStripMenuItem"
+        Me.HistoryToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
+        Me.HistoryToolStripMenuItem.Text = "History"
         '
         'ExitToolStripMenuItem
         '
@@ -325,10 +325,10 @@ Partial Class Form1
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EaraseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DecryptedMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EncryptedMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HistoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EraseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InputToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OutputToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeywordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OutputTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -336,7 +336,7 @@ Partial Class Form1
     Friend WithEvents KeyWordBox As System.Windows.Forms.TextBox
     Friend WithEvents EncryptButton As System.Windows.Forms.Button
     Friend WithEvents AllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HistoryToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HistoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextColorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -198,15 +198,15 @@ Public Class Form1
         End
     End Sub
 
-    Private Sub DecryptedMessageToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DecryptedMessageToolStripMenuItem.Click
+    Private Sub InputToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InputToolStripMenuItem.Click
         InputTextBox.Text = ""
     End Sub
 
-    Private Sub EncryptedMessageToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EncryptedMessageToolStripMenuItem.Click
+    Private Sub OutputToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OutputToolStripMenuItem.Click
         OutputTextBox.Text = ""
     End Sub
 
-    Private Sub HistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HistoryToolStripMenuItem.Click
+    Private Sub KeywordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KeywordToolStripMenuItem.Click
         KeyWordBox.Text = ""
     End Sub
 
@@ -219,7 +219,7 @@ Public Class Form1
     ''' <summary>
     ''' Clears the same fields as All, then confirms with a message.
     ''' </summary>
-    Private Sub HistoryToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles HistoryToolStripMenuItem1.Click
+    Private Sub HistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HistoryToolStripMenuItem.Click
         OutputTextBox.Text = ""
         InputTextBox.Text = ""
         KeyWordBox.Text = ""

@@ -81,7 +81,7 @@ Public Class Form1Tests
         Using f As New CipherBot2010.Form1
             f.Show()
             Dim boxes = {"InputTextBox", "OutputTextBox", "KeyWordBox"}
-            Dim items = {"DecryptedMessageToolStripMenuItem", "EncryptedMessageToolStripMenuItem", "HistoryToolStripMenuItem"}
+            Dim items = {"InputToolStripMenuItem", "OutputToolStripMenuItem", "KeywordToolStripMenuItem"}
             For i = 0 To 2
                 For Each box In boxes
                     f.Controls(box).Text = "text"
@@ -91,12 +91,12 @@ Public Class Form1Tests
                     Assert.Equal(If(box = boxes(i), "", "text"), f.Controls(box).Text)
                 Next
             Next
-            For Each item In {"AllToolStripMenuItem", "HistoryToolStripMenuItem1"}
+            For Each item In {"AllToolStripMenuItem", "HistoryToolStripMenuItem"}
                 For Each box In boxes
                     f.Controls(box).Text = "text"
                 Next
                 ' Only History confirms with a message.
-                Assert.Equal(item = "HistoryToolStripMenuItem1", Click(f, item))
+                Assert.Equal(item = "HistoryToolStripMenuItem", Click(f, item))
                 For Each box In boxes
                     Assert.Equal("", f.Controls(box).Text)
                 Next
