@@ -25,7 +25,7 @@ Partial Class Form1
         Me.Label1 = New System.Windows.Forms.Label()
         Me.InputTextBox = New System.Windows.Forms.TextBox()
         Me.DecryptButton = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.ExitButton = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EraseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -85,14 +85,14 @@ Partial Class Form1
         Me.DecryptButton.Text = "&Decrypt"
         Me.DecryptButton.UseVisualStyleBackColor = True
         '
-        'Button2
+        'ExitButton
         '
-        Me.Button2.Location = New System.Drawing.Point(740, 476)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 4
-        Me.Button2.Text = "&Exit"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.ExitButton.Location = New System.Drawing.Point(740, 476)
+        Me.ExitButton.Name = "ExitButton"
+        Me.ExitButton.Size = New System.Drawing.Size(75, 23)
+        Me.ExitButton.TabIndex = 4
+        Me.ExitButton.Text = "&Exit"
+        Me.ExitButton.UseVisualStyleBackColor = True
         '
         'MenuStrip1
         '
@@ -303,7 +303,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.OutputTextBox)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.ExitButton)
         Me.Controls.Add(Me.DecryptButton)
         Me.Controls.Add(Me.InputTextBox)
         Me.Controls.Add(Me.Label1)
@@ -322,7 +322,7 @@ Partial Class Form1
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents InputTextBox As System.Windows.Forms.TextBox
     Friend WithEvents DecryptButton As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents ExitButton As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EraseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -190,7 +190,7 @@ Public Class Form1
     ''' <summary>
     ''' End stops the application at once without raising the form's closing events.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub ExitButton_Click(sender As Object, e As EventArgs) Handles ExitButton.Click
         End
     End Sub
 
