@@ -63,7 +63,7 @@ Public Class Form1
         Next
 
         'Set the Output String as the Active Out String
-        OutputTextBox.Text = (EncryptInput)
+        OutputTextBox.Text = EncryptInput
     End Sub
 
     ' Alphabet Encoding Sub -- Builds the Cipher Code
@@ -95,7 +95,7 @@ Public Class Form1
         Dim n As Integer = 1
         ' The first keyword letter is always placed, so the loop below starts comparing from i =
         ' 1.
-        KeywordOutput(0) = (KeywordInput(0))
+        KeywordOutput(0) = KeywordInput(0)
 
         'Grab Other Letters of Keyword 
         For i = 0 To KeywordInput.Length - 1
@@ -169,7 +169,7 @@ Public Class Form1
                     'If Letter is not a double
                     If exists = False Then
                         'Add Letter to Output String for Cipher
-                        KeywordOutput(n) = (Alphabet(i))
+                        KeywordOutput(n) = Alphabet(i)
 
                         'Increment the Output Position (n)
                         n = n + 1
